@@ -116,46 +116,46 @@ Module MaryStoryScenes
 
         ' Giving the back colour the fore colour and clearing the text leaves a solid block of 10
         ' by 10 units.
-        BottomForm.piedi(103).BackColor = BottomForm.piedi(103).ForeColor
-        BottomForm.piedi(103).Text = ""
+        MainForm.piedi(103).BackColor = MainForm.piedi(103).ForeColor
+        MainForm.piedi(103).Text = ""
 
-        BottomForm.piedi(103).Width = 10 * gX
-        BottomForm.piedi(103).Height = 10 * gY
+        MainForm.piedi(103).Width = 10 * gX
+        MainForm.piedi(103).Height = 10 * gY
 
 
-        BottomForm.piedi(103).Top = 20 * gY
+        MainForm.piedi(103).Top = 20 * gY
 
-        BottomForm.hunter.Width = 27 * gX
-        BottomForm.hunter.Height = 18 * gY
-        BottomForm.hunter.Width = 27 * gX
-        BottomForm.hunter.Height = 18 * gY
+        MainForm.hunter.Width = 27 * gX
+        MainForm.hunter.Height = 18 * gY
+        MainForm.hunter.Width = 27 * gX
+        MainForm.hunter.Height = 18 * gY
 
         ' All four lines take button 1's ForeColor, so restyling GameForm.bn(1) recolours this
         ' frame too.
         For i = 0 To 3
-            BottomForm.Line1(i).BackColor = GameForm.bn(1).ForeColor
-            BottomForm.Line1(i).Text = ""
+            MainForm.Line1(i).BackColor = GameForm.bn(1).ForeColor
+            MainForm.Line1(i).Text = ""
         Next
 
-        BottomForm.Line1(0).Left = 0
-        BottomForm.Line1(0).Top = 482 * gY
-        BottomForm.Line1(0).Width = 704 * gX
-        BottomForm.Line1(0).Height = 2
+        MainForm.Line1(0).Left = 0
+        MainForm.Line1(0).Top = 482 * gY
+        MainForm.Line1(0).Width = 704 * gX
+        MainForm.Line1(0).Height = 2
 
-        BottomForm.Line1(1).Left = 0
-        BottomForm.Line1(1).Top = 485 * gY
-        BottomForm.Line1(1).Width = 707 * gX
-        BottomForm.Line1(1).Height = 2
+        MainForm.Line1(1).Left = 0
+        MainForm.Line1(1).Top = 485 * gY
+        MainForm.Line1(1).Width = 707 * gX
+        MainForm.Line1(1).Height = 2
 
-        BottomForm.Line1(2).Left = 702 * gX
-        BottomForm.Line1(2).Top = 0
-        BottomForm.Line1(2).Width = 1 * gX
-        BottomForm.Line1(2).Height = 482 * gY
+        MainForm.Line1(2).Left = 702 * gX
+        MainForm.Line1(2).Top = 0
+        MainForm.Line1(2).Width = 1 * gX
+        MainForm.Line1(2).Height = 482 * gY
 
-        BottomForm.Line1(3).Left = 705 * gX
-        BottomForm.Line1(3).Top = 0
-        BottomForm.Line1(3).Width = 1 * gX
-        BottomForm.Line1(3).Height = 485 * gY
+        MainForm.Line1(3).Left = 705 * gX
+        MainForm.Line1(3).Top = 0
+        MainForm.Line1(3).Width = 1 * gX
+        MainForm.Line1(3).Height = 485 * gY
 
     End Sub
     ''' <summary>
@@ -2044,6 +2044,7 @@ Module MaryStoryScenes
         primaSCUOLA()
         scherzi()
         aiutano()
+        nuoveSUORE()
 
 
 
