@@ -49,8 +49,8 @@ Friend Class Player
                 Exit Sub
             End If
         Next
-        If Clicking Then
-        ElseIf steps.Count > 0 Then
+        If Clicking Then Exit Sub
+        If steps.Count > 0 Then
             If steps.Peek()() Then steps.Dequeue()
         ElseIf GameState.lettera < 0 Then
             Throw New GameWaits()
@@ -89,7 +89,6 @@ Friend Module Game
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
     End Sub
-
 
     ' Runs a test's body a on the game's thread, where the game was started once, and waits for it.
     Public Sub InGame(ByVal a As Action)
