@@ -195,6 +195,8 @@ Module GameState
     Public Sub SCHIOCCquit(ByVal k As Integer)
         Select Case k
             Case 0
+                ' Closes the windows first, so that none is left for Mono to finalize at the end.
+                Application.Exit()
                 End
             Case 1
                 mz("Click the answers.  The left arrow shows your points.  On the horse, Up rides on, Down stops.  When asked, click a picture on the map.")
