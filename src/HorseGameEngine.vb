@@ -31,12 +31,11 @@ Module HorseGameEngine
         Next
     End Sub
 
-    ' Moves c in steps from where it is to x, y.
-    Private Sub vola(ByVal c As Control, ByVal x As Integer, ByVal y As Integer)
-        Dim x0 As Integer = c.Left
-        Dim y0 As Integer = c.Top
+    ' Moves c in steps from where it is to p.
+    Private Sub vola(ByVal c As Control, ByVal p As Point)
+        Dim p0 As Point = c.Location
         For k = 1 To 10
-            c.Location = New Point(x0 + (x - x0) * k / 10, y0 + (y - y0) * k / 10)
+            c.Location = New Point(p0.X + (p.X - p0.X) * k / 10, p0.Y + (p.Y - p0.Y) * k / 10)
             aspetta(30)
         Next
     End Sub
@@ -146,8 +145,8 @@ Module HorseGameEngine
         b.Location = MainForm.hunter.Location
         b.Visible = True
         b.BringToFront()
-        vola(b, MainForm.alberi(n).Left, MainForm.alberi(n).Top)
-        vola(b, MainForm.hunter.Left, MainForm.hunter.Top)
+        vola(b, MainForm.alberi(n).Location)
+        vola(b, MainForm.hunter.Location)
         b.Visible = False
     End Sub
 
@@ -158,7 +157,7 @@ Module HorseGameEngine
         MainForm.hunter.BackColor = MainForm.piedi(103).BackColor
         MainForm.hunter.Location = MainForm.piedi(103).Location
         MainForm.hunter.BringToFront()
-        vola(MainForm.hunter, MainForm.monti(9).Left, MainForm.monti(9).Top)
+        vola(MainForm.hunter, MainForm.monti(9).Location)
         MainForm.hunter.BackColor = Color.Transparent
         mz(GetCaption(2) & MainForm.monti(9).Text)
     End Sub
