@@ -49,6 +49,8 @@ Module HorseGameEngine
         schermX2()
         schermX3()
         MainForm.hunter.Text = GetCaption(13)
+        ' Under Mono a label draws no line that does not fit: the rider sizes to its text.
+        MainForm.hunter.AutoSize = True
         MainForm.hunter.Location = MainForm.alberi(n).Location
         MainForm.hunter.BringToFront()
         nascondiRISPOSTE()
@@ -142,6 +144,7 @@ Module HorseGameEngine
     ' The boomerang flies from the rider to picture alberi(n) and back.
     Public Sub boom2(ByVal n As Integer)
         Dim b As Label = MainForm.piedi(0)
+        b.AutoSize = True
         b.Location = MainForm.hunter.Location
         b.Visible = True
         b.BringToFront()
@@ -152,6 +155,8 @@ Module HorseGameEngine
 
     ' The voyage: the ship sails from piedi(103) to the port, monti(9).
     Public Sub boraring()
+        ' The ship keeps the size that schermXbora gives it.
+        MainForm.hunter.AutoSize = False
         schermXbora()
         ' The ship takes the colour of the block it leaves from while it sails.
         MainForm.hunter.BackColor = MainForm.piedi(103).BackColor

@@ -111,6 +111,19 @@ Public Class MapTests
     End Sub
 
     <Fact>
+    Public Sub TheRiderAndTheBoomerangFitTheirTextAfterTheVoyageShip()
+        InGame(Sub()
+                   Dim fits = Function(c As Control) c.Width >= c.PreferredSize.Width AndAlso c.Height >= c.PreferredSize.Height
+                   Play(Sub() boraring())
+                   Assert.Equal(New Size(CInt(27 * gX), CInt(18 * gY)), Map.hunter.Size)
+                   Play(Sub() cavallo(23), Arrow(1003))
+                   Assert.True(fits(Map.hunter))
+                   Watch = Function() Map.piedi(0).Visible AndAlso fits(Map.piedi(0))
+                   Assert.Contains(True, Play(Sub() boom2(3)).Seen)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheRiderShakesAndJumpsBackToItsPlace()
         InGame(Sub()
                    Dim place = Map.hunter.Location
