@@ -2101,7 +2101,7 @@ Module MaryStoryScenes
             ' These two calls ask the same questions as oroCORRE and oroCITTA and end with the
             ' same "0gold rushes" tags, so wording changes belong in both places.
             mu("Gold rushes were...@1850s  to   1870s           @1980s  to   2002             @1770 and Captain Cook@ @0gold rushes, 1850s-1870s")
-            mu("Gold rushes were...@Huge crowds came from overseas.@Lots of aborigines came.               @6000 came by ship.                         @Big crowds from other countries.@0gold rushes, from overseas")
+            mu("Gold rushes were...@Huge crowds came from overseas.@Lots of aborigines came.               @6000 came by ship.                         @ @Big crowds from other countries.@0gold rushes, from overseas")
             ' This goes on to stipendi, as oroCITTA does after its right answer.
             stipendi()
         Else

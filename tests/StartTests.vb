@@ -52,4 +52,23 @@ Public Class StartTests
                    Assert.False(Quiz.cuore(0).Visible Or Quiz.fame(0).Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ChapterSixsGoldRushQuestionsShowTheirHintOnAWrongAnswer()
+        InGame(Sub()
+                   Dim fourth As Boolean
+                   ' Seed 1's first Rnd is below 0.5, so wisd() takes the gold rush branch.
+                   Dim p = PlayUntilAsked(Sub()
+                                              Rnd(-1)
+                                              Randomize(1)
+                                              ChapterSixExtra()
+                                          End Sub,
+                                          Answer(0), Answer(1), Answer(0), Answer(0), AnswerText("1850s  to   1870s"),
+                                          Act(Sub() fourth = Quiz.bn(3).Visible), AnswerText("Lots of aborigines came."),
+                                          AnswerText("Huge crowds came from overseas."))
+                   Assert.False(fourth)
+                   Assert.Equal("Big crowds from other countries.", p.Messages.Last())
+                   Assert.Equal("0gold rushes, from overseas", ultimo6(1))
+               End Sub)
+    End Sub
 End Class
