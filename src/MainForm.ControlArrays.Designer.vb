@@ -1,6 +1,6 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
-#Region "Web Form Designer Generated Code "
+#Region "Windows Form Designer generated code "
 
 
     Public WithEvents _alberi_17 As System.Windows.Forms.PictureBox
