@@ -179,8 +179,8 @@ Module HorseGameEngine
         MainForm.linea(n).Location = fuori
     End Sub
 
-    ' The hidden test button.
-    Public Sub zzzz()
+    ' The hidden test button opens the menu.
+    Public Sub apriMENU()
         ShowStartMenu()
     End Sub
 End Module

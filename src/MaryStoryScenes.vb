@@ -2144,6 +2144,6 @@ Module MaryStoryScenes
     End Sub
 
     Public Sub prova2()
-        zzzz()
+        apriMENU()
     End Sub
 End Module
