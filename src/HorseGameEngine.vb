@@ -12,7 +12,7 @@ Module HorseGameEngine
     ' The last map picture clicked, -1 while none.
     Private cliccato As Integer = -1
 
-    Public Sub SCHsch(ByVal a As Integer, ByVal b As Integer)
+    Public Sub segnaVIA(ByVal a As Integer, ByVal b As Integer)
         vie(b) = a
     End Sub
 

@@ -56,7 +56,7 @@ Module MaryStoryScenes
     End Function
 
     ''' <summary>
-    ''' Every first argument from 0 to 33 except 2 is passed to SCHsch exactly once. The second
+    ''' Every first argument from 0 to 33 except 2 is passed to segnaVIA exactly once. The second
     ''' arguments cover 0 to 26, with 3, 4, 6, 7, 23 and 24 each passed twice.
     ''' </summary>
     Public Sub schermX2()
@@ -64,42 +64,42 @@ Module MaryStoryScenes
         GameForm.Quit(1).Tag = "ON"
 
 
-        SCHsch(0, 24)
+        segnaVIA(0, 24)
         ' Pairs 33 with 26 and 32 with 25.
         For i = 0 To 1
-            SCHsch(33 - i, 26 - i)
+            segnaVIA(33 - i, 26 - i)
         Next
         ' Pairs 31 with 7 and 30 with 6.
         For i = 0 To 1
-            SCHsch(31 - i, 7 - i)
+            segnaVIA(31 - i, 7 - i)
         Next
         ' Pairs 29 with 23, down to 25 with 19.
         For i = 0 To 4
-            SCHsch(29 - i, 23 - i)
+            segnaVIA(29 - i, 23 - i)
         Next
         ' Pairs 24 with 5, down to 20 with 1.
         For i = 0 To 4
-            SCHsch(24 - i, 5 - i)
+            segnaVIA(24 - i, 5 - i)
         Next
         ' Pairs 19 with 18, down to 7 with 6. Index 6 is left for the loop below.
         For i = 0 To 12
-            SCHsch(19 - i, 18 - i)
+            segnaVIA(19 - i, 18 - i)
         Next
 
         ' Pairs 5 with 3 and 6 with 4. Both second arguments were already passed above, so moving
         ' these calls changes which call comes last for those values.
         For i = 5 To 6
-            SCHsch(i, i - 2)
+            segnaVIA(i, i - 2)
         Next
 
 
         ' Pairs 3 with 23 and 4 with 24, both repeating second arguments used earlier.
         For i = 3 To 4
-            SCHsch(i, i + 20)
+            segnaVIA(i, i + 20)
         Next
 
         ' After this call, 2 is the only first argument from 0 to 33 that was never passed.
-        SCHsch(1, 0)
+        segnaVIA(1, 0)
     End Sub
 
     Public Sub schermX3()
