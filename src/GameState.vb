@@ -144,8 +144,8 @@ Module GameState
     End Sub
 
     ' A coin toss.
-    Public Function wisd() As Boolean
-        wisd = Rnd() < 0.5
+    Public Function testaCROCE() As Boolean
+        testaCROCE = Rnd() < 0.5
     End Function
 
     ' A random whole number from 0 to n - 1.

@@ -265,9 +265,9 @@ Module MaryStoryScenes
         Select Case lettera
             Case 0
                 cuore(10, 10)
-                ' wisd() decides whether the stopping question comes next or the horse scene
+                ' testaCROCE() decides whether the stopping question comes next or the horse scene
                 ' starts at once.
-                If wisd() Then
+                If testaCROCE() Then
                     fermaCORRI2()
                 Else
                     cavallo(0)
@@ -684,8 +684,8 @@ Module MaryStoryScenes
                 mz2("Starts with ''S''...")
                 bibbia()
             Case 1
-                ' wisd() picks the long list (bibbia2) or the short one (bibbia3).
-                If wisd() Then
+                ' testaCROCE() picks the long list (bibbia2) or the short one (bibbia3).
+                If testaCROCE() Then
                     bibbia2()
                 Else
                     bibbia3()
@@ -1114,8 +1114,8 @@ Module MaryStoryScenes
 
             Case 1
                 risultato("...made a good floor.", "friends brother carpentry")
-                ' The extra walls question is asked only when wisd() is true.
-                If wisd() Then
+                ' The extra walls question is asked only when testaCROCE() is true.
+                If testaCROCE() Then
                     mu("The walls were...@split logs  @rusty iron@ @Iron on houses invented later.")
                 End If
                 primaSCUOLA2()
@@ -1289,8 +1289,9 @@ Module MaryStoryScenes
         End Select
     End Sub
     Public Sub ripette()
-        ' When wisd() is true the five-item list is shown; otherwise the three-item ripette2 runs.
-        If wisd() Then
+        ' When testaCROCE() is true the five-item list is shown; otherwise the three-item ripette2
+        ' runs.
+        If testaCROCE() Then
             GameForm.fn(0).Text = "-1 Did all of these ..."
             GameForm.bn(0).Text = "helped the poor.                                         "
             GameForm.bn(1).Text = "lived poor                                                   "
@@ -1452,7 +1453,7 @@ Module MaryStoryScenes
                 risultato("Then she tapped Mary with a stick.", "friends sisters jokes")
             Case 2
                 altriScherzi()
-                If wisd() <> 0 Then mu("Her sisters were...@joking with her.@testing her.       ")
+                If testaCROCE() <> 0 Then mu("Her sisters were...@joking with her.@testing her.       ")
 
             Case 1000
                 mostraPUNTI()
@@ -1670,8 +1671,8 @@ Module MaryStoryScenes
         menu()
         Select Case lettera
             Case 0
-                ' wisd() picks povertA (eight items) or povertA2 (five items).
-                If wisd() Then
+                ' testaCROCE() picks povertA (eight items) or povertA2 (five items).
+                If testaCROCE() Then
                     ' This is the same two-visibility test as StartChapterSix, with the same -50
                     ' arguments. ChapterSevenEnd uses -38 and also tells the player.
                     If GameForm.cuore(1).Visible And GameForm.fame(1).Visible Then cuore(-50, -50)
@@ -2030,7 +2031,7 @@ Module MaryStoryScenes
     End Sub
 
     Public Sub ChapterFourExtra()
-        If wisd() Then
+        If testaCROCE() Then
             deveSUORA()
             grigi()
 
@@ -2057,7 +2058,7 @@ Module MaryStoryScenes
         SCHIOCCfiumi(0)
 
         ' elemonsia and ripette run together or not at all.
-        If wisd() Then
+        If testaCROCE() Then
             elemonsia()
 
             ripette()
@@ -2076,14 +2077,14 @@ Module MaryStoryScenes
         anmDO()
         If GameForm.cuore(1).Visible And GameForm.fame(1).Visible Then cuore(-50, -50)
 
-        If wisd() Then
+        If testaCROCE() Then
             suoreAMICI()
         Else
             suoreAMICIf()
         End If
 
-        ' This is a second wisd() call, separate from the one above.
-        If wisd() Then
+        ' This is a second testaCROCE() call, separate from the one above.
+        If testaCROCE() Then
             ShowStartMenu()
         End If
 
@@ -2091,7 +2092,7 @@ Module MaryStoryScenes
     End Sub
 
     Public Sub ChapterSixExtra()
-        If wisd() Then
+        If testaCROCE() Then
 
             scrivere()
             trovaLAVORO()
@@ -2125,11 +2126,11 @@ Module MaryStoryScenes
     End Sub
 
     ''' <summary>
-    ''' The heart message and the three extra scenes appear only when wisd() is true; prima and the
-    ''' closing message always run.
+    ''' The heart message and the three extra scenes appear only when testaCROCE() is true; prima
+    ''' and the closing message always run.
     ''' </summary>
     Public Sub ChapterSevenEnd()
-        If wisd() Then
+        If testaCROCE() Then
             If GameForm.cuore(1).Visible And GameForm.fame(1).Visible Then
                 cuore(-38, -38)
                 mzMENU("Your heart has gone down.  Try to find some new things.")

@@ -57,7 +57,7 @@ Public Class StartTests
     Public Sub ChapterSixsGoldRushQuestionsShowTheirHintOnAWrongAnswer()
         InGame(Sub()
                    Dim fourth As Boolean
-                   ' Seed 1's first Rnd is below 0.5, so wisd() takes the gold rush branch.
+                   ' Seed 1's first Rnd is below 0.5, so testaCROCE() takes the gold rush branch.
                    Dim p = PlayUntilAsked(Sub()
                                               Rnd(-1)
                                               Randomize(1)
