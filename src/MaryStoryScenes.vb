@@ -1453,7 +1453,7 @@ Module MaryStoryScenes
                 risultato("Then she tapped Mary with a stick.", "friends sisters jokes")
             Case 2
                 altriScherzi()
-                If testaCROCE() <> 0 Then mu("Her sisters were...@joking with her.@testing her.       ")
+                If testaCROCE() Then mu("Her sisters were...@joking with her.@testing her.       ")
 
             Case 1000
                 mostraPUNTI()
