@@ -127,8 +127,6 @@ Module MaryStoryScenes
 
         MainForm.hunter.Width = 27 * gX
         MainForm.hunter.Height = 18 * gY
-        MainForm.hunter.Width = 27 * gX
-        MainForm.hunter.Height = 18 * gY
 
         ' All four lines take button 1's ForeColor, so restyling GameForm.bn(1) recolours this
         ' frame too.
